@@ -13,15 +13,16 @@ Friend Module Ui
 
     ''' <summary>
     ''' Closes every other form that opens while the form under test lives (message boxes, the windows
-    ''' a menu opens) and returns what it closed: a message box's text, else the form's name.
+    ''' a menu opens) and returns what it closed, once a form: a message box's text, else the form's name.
     ''' </summary>
     Function CloseOthers(underTest As Form) As List(Of String)
         Dim closed As New List(Of String)
+        Dim seen As New HashSet(Of Form)
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f IsNot underTest AndAlso f.Visible Then
+                    If f IsNot underTest AndAlso f.Visible AndAlso seen.Add(f) Then
                         Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                         closed.Add(If(text Is Nothing, f.Name, CStr(text.GetValue(f))))
                         f.Close()
