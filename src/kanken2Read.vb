@@ -16,9 +16,9 @@ Module kanken2Read
 
     End Sub
 
-    Sub GetPair(ByVal OO As Integer)
-        Kanji = KanjiTbl(OO)
-        Kana = KanaTbl(OO)
+    Sub GetPair(ByVal Index As Integer)
+        Kanji = KanjiTbl(Index)
+        Kana = KanaTbl(Index)
     End Sub
 
 End Module
