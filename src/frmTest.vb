@@ -57,7 +57,7 @@ Public Class frmTest
     '時間切れ？
     Private Sub Tm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tm.Tick
         ' Saved so the Oops label returns to its prior state after the animation hides it.
-        Dim OutLbE As Boolean = lbE.Visible
+        Dim LbEWasVisible As Boolean = lbE.Visible
         Tcnt += 1
         ' Each tick is 20 seconds (Interval 20000), so time runs out on tick MaxOrderCnt + 1.
         If Tcnt > MaxOrderCnt Then
@@ -78,14 +78,13 @@ Public Class frmTest
             Pic2.Visible = True
             Pic2.Top = 0
             For I = 1 To 20
-                ' Left lands at 0 to 99 percent of the spare width; with 147 pixels spare and a
-                ' draw of 50, 73.5 rounds to even, giving 74.
+                ' Left lands at 0 to 99 percent of the spare width.
                 Pic2.Left = CInt((Me.Width - Pic2.Width) * oRand.Next(0, 100) / 100)
                 ' Twenty half-second steps take about 10 seconds; DoEvents lets each move paint.
                 System.Threading.Thread.Sleep(500)
                 Application.DoEvents()
             Next
-            lbE.Visible = OutLbE
+            lbE.Visible = LbEWasVisible
             lbK.Visible = True
             txtAnswer.Visible = True
             btnAnswer.Visible = True
